@@ -19,11 +19,11 @@ Public Class Form1
     '打开 串口设备
     Private Sub btnOpenPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenPort.Click
         Dim PortName As String = cmbCOM.SelectedItem.ToString()
-        RS232.PortName = PortName
         ' ASCII decoding turns any received byte above 7F into "?" in the ASCII view.
         RS232.Encoding = System.Text.Encoding.ASCII
 
         If Not RS232.IsOpen Then
+            RS232.PortName = PortName
             RS232.Open()
             btnSend.Enabled = True
         Else

@@ -19,10 +19,10 @@ Public Class Form1
             Exit Sub
         End If
         Dim comName As String = cmbCOM.SelectedItem.ToString
-        RS232.PortName = comName
         ' Characters outside ASCII are sent as "?".
         RS232.Encoding = System.Text.Encoding.ASCII
         If (Not RS232.IsOpen) Then
+            RS232.PortName = comName
             RS232.Open()
         Else
             MsgBox("~~通信端口打开错误(通信端口已被打开)~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
