@@ -88,10 +88,10 @@ Public Class Form1
     '显示接收到的串口信息
     Private Sub DisplayText(ByVal comData As String)
         ' DataReceived runs on a worker thread, so the text box update is sent back to the UI
-        ' thread, where DisplayText runs again.
+        ' thread, where DisplayText runs again; the worker does not wait for it.
         If txtReceive.InvokeRequired Then
             Dim x As New SetTextCallback(AddressOf DisplayText)
-            Me.Invoke(x, New Object() {(comData)})
+            Me.BeginInvoke(x, New Object() {(comData)})
         Else
             Me.txtReceive.Text = Me.txtReceive.Text & comData
         End If

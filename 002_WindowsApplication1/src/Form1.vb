@@ -74,8 +74,8 @@ Public Class Form1
     Private Sub DisplayText(ByVal comData As String)
         If Me.txtReceive.InvokeRequired Then
             Dim d As New SetTextCallback(AddressOf DisplayText)
-            ' Re-enters this method on the UI thread and waits until the text is appended.
-            Me.Invoke(d, New Object() {comData})
+            ' Re-enters this method on the UI thread without waiting for the text to be appended.
+            Me.BeginInvoke(d, New Object() {comData})
         Else
             Me.txtReceive.Text += comData
         End If

@@ -55,8 +55,9 @@ Module Driver
         Assert.True(condition())
     End Sub
 
-    ' Mono never raises DataReceived: raises it as Windows does, from a worker thread, while this
-    ' (the form's) thread handles the Invoke that the handler makes.
+    ' Mono never raises DataReceived: raises it as Windows does, from a worker thread. This (the
+    ' form's) thread first waits for the handler to end without handling messages, as a Close
+    ' on Windows waits for it, then handles what the handler sent it.
     Sub RaiseDataReceived(ByVal port As SerialPort)
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim args As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), flags, Nothing, New Object() {SerialData.Chars}, Nothing)
@@ -70,10 +71,10 @@ Module Driver
                     failure = ex
                 End Try
             End Sub)
+        worker.IsBackground = True
         worker.Start()
-        While worker.IsAlive
-            Application.DoEvents()
-        End While
+        Assert.True(worker.Join(5000))
+        Application.DoEvents()
         If failure IsNot Nothing Then Throw failure
     End Sub
 
