@@ -18,13 +18,21 @@ Public Class Form1
 
     '打开 串口设备
     Private Sub btnOpenPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenPort.Click
+        If cmbCOM.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
         Dim PortName As String = cmbCOM.SelectedItem.ToString()
         ' ASCII decoding turns any received byte above 7F into "?" in the ASCII view.
         RS232.Encoding = System.Text.Encoding.ASCII
 
         If Not RS232.IsOpen Then
             RS232.PortName = PortName
-            RS232.Open()
+            Try
+                RS232.Open()
+            Catch ex As Exception
+                MsgBox("~~通信端口打开错误(" & ex.Message & ")~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             btnSend.Enabled = True
         Else
             MsgBox("~~通信端口打开错误(通信端口已被打开)~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)

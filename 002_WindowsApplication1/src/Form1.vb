@@ -23,7 +23,11 @@ Public Class Form1
         RS232.Encoding = System.Text.Encoding.ASCII
         If (Not RS232.IsOpen) Then
             RS232.PortName = comName
-            RS232.Open()
+            Try
+                RS232.Open()
+            Catch ex As Exception
+                MsgBox("~~通信端口打开错误(" & ex.Message & ")~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
+            End Try
         Else
             MsgBox("~~通信端口打开错误(通信端口已被打开)~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
             End

@@ -29,6 +29,17 @@ Partial Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub OpenWithNoPortSelectedDoesNothingAndAPortThatIsGoneShowsTheError()
+        form.cmbCOM.SelectedIndex = -1
+        form.btnOpenPort.PerformClick()
+        Assert.False(form.RS232.IsOpen)
+        form.cmbCOM.Items.Add("/dev/ttyACM9")
+        form.cmbCOM.SelectedItem = "/dev/ttyACM9"
+        Assert.Contains("通信端口打开错误(", ClickAndDismiss(form.btnOpenPort))
+        Assert.False(form.RS232.IsOpen)
+    End Sub
+
+    <Fact>
     Public Sub ClosingThePortThatIsNotOpenShowsTheError()
         Assert.Contains("通信端口还未打开", ClickAndDismiss(form.btnClosePort))
         Assert.False(form.RS232.IsOpen)

@@ -8,13 +8,6 @@ Partial Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub OpenWithNoPortSelectedDoesNothing()
-        form.cmbCOM.SelectedIndex = -1
-        form.btnOpenPort.PerformClick()
-        Assert.False(form.RS232.IsOpen)
-    End Sub
-
-    <Fact>
     Public Sub CloseClosesThePort()
         form.btnOpenPort.PerformClick()
         form.btnClosePort.PerformClick()
