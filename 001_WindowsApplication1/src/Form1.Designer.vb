@@ -129,6 +129,7 @@ Partial Class Form1
         '
         'btnSend
         '
+        Me.btnSend.Enabled = False
         Me.btnSend.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.btnSend.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSend.ImageIndex = 2

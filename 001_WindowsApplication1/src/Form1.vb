@@ -47,6 +47,7 @@ Public Class Form1
             MsgBox("~~通信端口还未打开~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
         Else
             RS232.Close()
+            btnSend.Enabled = False
         End If
         picCOM.Image = picOFF.Image
     End Sub

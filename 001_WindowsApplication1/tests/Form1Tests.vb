@@ -2,6 +2,7 @@ Partial Public Class Form1Tests
 
     <Fact>
     Public Sub OpenOpensTheSelectedPortAndShowsItOn()
+        Assert.False(form.btnSend.Enabled)
         form.btnOpenPort.PerformClick()
         Assert.True(form.RS232.IsOpen)
         Assert.Equal("/dev/ttyACM0", form.RS232.PortName)
@@ -15,6 +16,7 @@ Partial Public Class Form1Tests
         form.btnClosePort.PerformClick()
         Assert.False(form.RS232.IsOpen)
         Assert.Same(form.picOFF.Image, form.picCOM.Image)
+        Assert.False(form.btnSend.Enabled)
     End Sub
 
     <Fact>

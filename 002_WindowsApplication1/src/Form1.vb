@@ -86,7 +86,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
-        ' The port must be open or Write throws. Values go out as NC, G0, Ci0, each ending in a
+        If Not RS232.IsOpen Then
+            MsgBox("~~通信端口还未打开~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        ' Values go out as NC, G0, Ci0, each ending in a
         ' carriage return; an empty box still sends a lone CR.
         RS232.Write(txtSend1.Text & vbCr)
         RS232.Write(txtSend2.Text & vbCr)

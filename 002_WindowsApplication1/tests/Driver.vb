@@ -41,8 +41,11 @@ Module Driver
                 Next
             End Sub
         timer.Start()
-        button.PerformClick()
-        timer.Dispose()
+        Try
+            button.PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
         Return text
     End Function
 

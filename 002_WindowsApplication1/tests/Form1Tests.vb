@@ -15,6 +15,11 @@ Partial Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SendWithThePortClosedShowsTheError()
+        Assert.Contains("通信端口还未打开", ClickAndDismiss(form.btnSend))
+    End Sub
+
+    <Fact>
     Public Sub SendWritesTheThreeValuesAndReceiveShowsWhatComesBack()
         Dim sent As String = "12" & vbCr & "G05" & vbCr & "C7" & vbCr
         form.btnOpenPort.PerformClick()
