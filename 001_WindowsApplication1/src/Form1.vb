@@ -87,8 +87,8 @@ Public Class Form1
             Dim i As Integer
             Dim ss As String
             For i = 0 To bytes - 1
-                ' Hex adds no leading zero or separator, so bytes 0A, FF, 01 show as "AFF1".
-                ss = ss & Hex(comBuffer(i))
+                ' Two digits a byte, so bytes 0A, FF, 01 show as "0AFF01".
+                ss = ss & Hex(comBuffer(i)).PadLeft(2, "0"c)
             Next
             DisplayText(ss)
         End If

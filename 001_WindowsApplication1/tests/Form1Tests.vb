@@ -29,7 +29,7 @@ Partial Public Class Form1Tests
             RaiseDataReceived(form.RS232)
         Next
         Assert.Equal(New Byte() {1, 2, 3, 4, 1, 2, 3, 4}, IO.File.ReadAllBytes(Environment.GetEnvironmentVariable("DEVICE_LOG")))
-        Assert.Equal("1234" & ChrW(1) & ChrW(2) & ChrW(3) & ChrW(4), form.txtReceive.Text)
+        Assert.Equal("01020304" & ChrW(1) & ChrW(2) & ChrW(3) & ChrW(4), form.txtReceive.Text)
     End Sub
 
     <Fact>
