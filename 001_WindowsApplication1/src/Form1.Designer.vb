@@ -51,7 +51,7 @@ Partial Class Form1
         Me.radFormat2 = New System.Windows.Forms.RadioButton()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.btnClear = New System.Windows.Forms.Button()
-        Me.rbRAsc = New System.Windows.Forms.CheckBox()
+        Me.chkReceiveAscii = New System.Windows.Forms.CheckBox()
         CType(Me.picOFF, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picON, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picCOM, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -328,22 +328,22 @@ Partial Class Form1
         Me.btnClear.Text = "清空接收区"
         Me.btnClear.UseVisualStyleBackColor = True
         '
-        'rbRAsc
+        'chkReceiveAscii
         '
-        Me.rbRAsc.AutoSize = True
-        Me.rbRAsc.Location = New System.Drawing.Point(36, 341)
-        Me.rbRAsc.Name = "rbRAsc"
-        Me.rbRAsc.Size = New System.Drawing.Size(75, 18)
-        Me.rbRAsc.TabIndex = 30
-        Me.rbRAsc.Text = "ASCII码"
-        Me.rbRAsc.UseVisualStyleBackColor = True
+        Me.chkReceiveAscii.AutoSize = True
+        Me.chkReceiveAscii.Location = New System.Drawing.Point(36, 341)
+        Me.chkReceiveAscii.Name = "chkReceiveAscii"
+        Me.chkReceiveAscii.Size = New System.Drawing.Size(75, 18)
+        Me.chkReceiveAscii.TabIndex = 30
+        Me.chkReceiveAscii.Text = "ASCII码"
+        Me.chkReceiveAscii.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(522, 377)
-        Me.Controls.Add(Me.rbRAsc)
+        Me.Controls.Add(Me.chkReceiveAscii)
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.DateTimePicker1)
@@ -407,6 +407,6 @@ Partial Class Form1
     Friend WithEvents radFormat2 As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnClear As System.Windows.Forms.Button
-    Friend WithEvents rbRAsc As System.Windows.Forms.CheckBox
+    Friend WithEvents chkReceiveAscii As System.Windows.Forms.CheckBox
 
 End Class

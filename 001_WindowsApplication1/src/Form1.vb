@@ -76,7 +76,7 @@ Public Class Form1
         If e.EventType <> System.IO.Ports.SerialData.Chars Then
             Exit Sub
         End If
-        If rbRAsc.Checked = True Then
+        If chkReceiveAscii.Checked = True Then
             Dim retData As String
             retData = RS232.ReadExisting()
             Me.DisplayText(retData)

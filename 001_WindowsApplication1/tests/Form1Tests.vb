@@ -23,7 +23,7 @@ Partial Public Class Form1Tests
     Public Sub SendWritesTheFourTestBytesAndReceiveShowsThemInHexOrAscii()
         form.btnOpenPort.PerformClick()
         For Each ascii As Boolean In {False, True}
-            form.rbRAsc.Checked = ascii
+            form.chkReceiveAscii.Checked = ascii
             form.btnSend.PerformClick()
             WaitFor(Function() form.RS232.BytesToRead = 4)
             RaiseDataReceived(form.RS232)
