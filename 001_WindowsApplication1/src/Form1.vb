@@ -100,7 +100,7 @@ Public Class Form1
         ' thread, where DisplayText runs again; the worker does not wait for it.
         If txtReceive.InvokeRequired Then
             Dim x As New SetTextCallback(AddressOf DisplayText)
-            Me.BeginInvoke(x, New Object() {(comData)})
+            Me.BeginInvoke(x, New Object() {comData})
         Else
             Me.txtReceive.Text = Me.txtReceive.Text & comData
         End If
@@ -109,12 +109,9 @@ Public Class Form1
     '发送框，测试发送
     Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
         Dim arrData() As Byte
-        Dim i, j As Integer
         ' These four fixed bytes are always sent, whatever is typed in the text boxes.
         arrData = {1, 2, 3, 4}
-        i = 0
-        j = 4
-        RS232.Write(arrData, i, j)
+        RS232.Write(arrData, 0, arrData.Length)
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
