@@ -68,7 +68,6 @@ Public Class Form1
                 ' This may hold only part of a reply; a later event appends the rest.
                 Dim ReceiveData As String = RS232.ReadExisting()
                 DisplayText(ReceiveData)
-                Exit Select
             Case SerialData.Eof
                 Exit Select
         End Select
