@@ -89,8 +89,8 @@ Public Class Form1
             MsgBox("~~通信端口还未打开~~", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical)
             Exit Sub
         End If
-        ' Values go out as NC, G0, Ci0, each ending in a
-        ' carriage return; an empty box still sends a lone CR.
+        ' Values go out as NC, G0, Ci0, each ending in a carriage return; an empty box still
+        ' sends a lone CR.
         RS232.Write(txtSend1.Text & vbCr)
         RS232.Write(txtSend2.Text & vbCr)
         RS232.Write(txtSend3.Text & vbCr)
